@@ -14,7 +14,7 @@ Public Class Form1
         ' The list holds "1" to "3"; with nothing selected this becomes 0 and no round is rolled.
         intNumberToPlay = cboNumGames.SelectedItem
         Dim strRolls As String = ""
-        If IsNumeric(txtGuess.Text) Then
+        If IsNumeric(txtGuess.Text) AndAlso Math.Abs(CDbl(txtGuess.Text)) <= Integer.MaxValue Then
             Dim intTest As Integer
             intGuess = txtGuess.Text()
             For intTest = 1 To intNumberToPlay

@@ -59,7 +59,7 @@ Public Class GameTests
             form.Show()
             Play(form, 1, False, "3")
             Dim rolls As String = form.lblShowRolls.Text
-            For Each guess As String In {"abc", ""}
+            For Each guess As String In {"abc", "", "99999999999"}
                 Dim message As Object = Nothing
                 AfterTick(Sub()
                               ' Mono's message box is a form of its own that keeps its text in a private field.
