@@ -15,9 +15,8 @@ Public Class Form1
         intNumberToPlay = cboNumGames.SelectedItem
         Dim strRolls As String = ""
         If IsNumeric(txtGuess.Text) AndAlso Math.Abs(CDbl(txtGuess.Text)) <= Integer.MaxValue Then
-            Dim intTest As Integer
-            intGuess = txtGuess.Text()
-            For intTest = 1 To intNumberToPlay
+            intGuess = txtGuess.Text
+            For intCount = 1 To intNumberToPlay
                 Randomize()
 
                 If Me.rdoSixSided.Checked Then
